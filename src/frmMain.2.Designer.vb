@@ -1,0 +1,67 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1COM As System.Windows.Forms.Label
+    Friend WithEvents Label2Bds As System.Windows.Forms.Label
+    Friend WithEvents cmbPort As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbBaud As System.Windows.Forms.ComboBox
+    Friend WithEvents btnConnect As System.Windows.Forms.Button
+    Friend WithEvents btnDisconnect As System.Windows.Forms.Button
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents ConnectCam1 As System.Windows.Forms.Button
+    Friend WithEvents DisconnectCam1 As System.Windows.Forms.Button
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label5SelectTrigger As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents txtAdresseCamera As System.Windows.Forms.TextBox
+    Friend WithEvents txtAdresseCp540 As System.Windows.Forms.TextBox
+    Friend WithEvents btOuvrirConnexionTcp As System.Windows.Forms.Button
+    Friend WithEvents btDeconnecterTcp As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label7devicettl As System.Windows.Forms.Label
+    Friend WithEvents ttlCamSettings As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Button3folder As System.Windows.Forms.Button
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents SerialPort2 As System.IO.Ports.SerialPort
+    Friend WithEvents EthParam As System.Windows.Forms.GroupBox
+    Friend WithEvents SerialParam As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4Utilities As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioBEth As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioBserial As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonInfo As System.Windows.Forms.Button
+    Friend WithEvents ButtonHelp As System.Windows.Forms.Button
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtportCP540 As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents LabelNet As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonSuivant As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrecedent As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3Network As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxCam2 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13TriggerCam2 As System.Windows.Forms.Label
+    Friend WithEvents txtAdressecam2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12IPaddress As System.Windows.Forms.Label
+    Friend WithEvents ConnectCam2 As System.Windows.Forms.Button
+    Friend WithEvents DisconnectCam2 As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxCam1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBScreen As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15SelectScreen As System.Windows.Forms.Label
+    Friend WithEvents UDPconnect As System.Windows.Forms.Button
+    Friend WithEvents textAdresseChronelec As System.Windows.Forms.TextBox
+    Friend WithEvents txtportTHbC As System.Windows.Forms.TextBox
+    Friend WithEvents THbCbox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents UDPdisconnect As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,109 @@
+Imports System.IO.Ports
+Imports System.Threading
+Imports AxAXISMEDIACONTROLLib
+Imports System.Net.Sockets
+Imports System.Text
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents rbChronelec As System.Windows.Forms.RadioButton
+    Friend WithEvents BouttonDE As System.Windows.Forms.Button
+    Friend WithEvents Label4info As System.Windows.Forms.Label
+    Friend WithEvents BouttonFR As System.Windows.Forms.Button
+    Friend WithEvents BouttonEN As System.Windows.Forms.Button
+    Friend WithEvents CP540Ctrl As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rtbReceived As System.Windows.Forms.RichTextBox
+    Friend WithEvents installH264dec As System.Windows.Forms.Button
+    Friend WithEvents BTAutofocus As System.Windows.Forms.Button
+    Friend WithEvents CP540Ctrl2 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents LastPicBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ButtonStartREC As System.Windows.Forms.Button
+    Friend WithEvents ButtonStopREC As System.Windows.Forms.Button
+    Friend WithEvents Player As System.Windows.Forms.TabPage
+    Friend WithEvents TimerREC As System.Windows.Forms.Timer
+    Friend WithEvents LabelREC As System.Windows.Forms.Label
+    Friend WithEvents Button4folder As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    ''' <summary>
+    ''' This is an ActiveX wrapper and must be created and called on a single-threaded apartment
+    ''' thread, so calls coming from the reception thread or serial events must be marshalled to the
+    ''' form first.
+    ''' </summary>
+    Friend WithEvents CamPreview As AxAXISMEDIACONTROLLib.AxAxisMediaControl
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents CheckBoxREC As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonZoomIn As System.Windows.Forms.Button
+    Friend WithEvents ButtonZoomOut As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonIMGFolder As System.Windows.Forms.Button
+    Friend WithEvents Label4FolderImg As System.Windows.Forms.Label
+    Friend WithEvents Label4FolderVideos As System.Windows.Forms.Label
+    Friend WithEvents ButtonVIDEOFolder As System.Windows.Forms.Button
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelRECseconds As System.Windows.Forms.Label
+    Friend WithEvents cameraPreV As AxAXISMEDIACONTROLLib.AxAxisMediaControl
+    Friend WithEvents MediaPreview As AxAXISMEDIACONTROLLib.AxAxisMediaControl
+    Friend WithEvents PitIn As AxAXISMEDIACONTROLLib.AxAxisMediaControl
+    Friend WithEvents ButtonUNLOCK As System.Windows.Forms.Button
+    Friend WithEvents TextBoxID As System.Windows.Forms.TextBox
+
+#Region " Variables Globales "
+
+    Private myPort As String()   ' Liste des ports COM, BDS et USB
+
+    Public _MonClientTcp As TcpClient    ' Client de connexions
+    ''' <summary>
+    ''' Dim at class level declares a Private field, so only _MonClientTcp can be reached from
+    ''' outside the form.
+    ''' </summary>
+    Dim _MonClientUdp As UdpClient    ' Client UDP
+    ''' <summary>
+    ''' Windows Forms controls may only be touched from the thread that created them, so anything
+    ''' this thread receives has to be handed back to the form's thread through Invoke or
+    ''' BeginInvoke before it reaches a control.
+    ''' </summary>
+    Dim _ThreadReception As Thread    ' Thread d'attente de Réception des données
+    Dim _Buffer As StringBuilder    ' Buffer permettant de gérer les réceptions sous plusieurs trames
+
+
+    ' variables visionneuse d'images
+
+    Private images() As String
+
+    ''' <summary>
+    ''' Starts at 0. Any index into images must stay between 0 and images.Length - 1, and an empty
+    ''' array leaves no valid value.
+    ''' </summary>
+    Private position As Integer
+
+    Dim FichierImageOuvert As String
+
+    Dim index As Integer
+    Private Offset As Point  ' position initiale de la souris par rapport au contrôle. 
+    Private _OffsetPointImageMembreSauvegarde As Point ' point de décalage de la position de l'image d'un membre - Permet de savoir au dessus de quelle image de quel membre on se trouve 
+    Private _PointDepartDeplacement As Point  ' point qui mémorise le coin supérieur gauche de l'image d'un membre pour le redéplacer lorsque le déplacement est annulé - ESC -
+
+#End Region
+
+End Class
