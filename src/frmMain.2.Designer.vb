@@ -57,7 +57,7 @@ Partial Class frmMain
     Friend WithEvents ComboBScreen As System.Windows.Forms.ComboBox
     Friend WithEvents Label15SelectScreen As System.Windows.Forms.Label
     Friend WithEvents UDPconnect As System.Windows.Forms.Button
-    Friend WithEvents textAdresseChronelec As System.Windows.Forms.TextBox
+    Friend WithEvents textAdresseSyvivex As System.Windows.Forms.TextBox
     Friend WithEvents txtportTHbC As System.Windows.Forms.TextBox
     Friend WithEvents THbCbox As System.Windows.Forms.GroupBox
     Friend WithEvents Label16 As System.Windows.Forms.Label

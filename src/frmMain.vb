@@ -11,7 +11,7 @@ Partial Public Class frmMain
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents rbChronelec As System.Windows.Forms.RadioButton
+    Friend WithEvents rbSyvivex As System.Windows.Forms.RadioButton
     Friend WithEvents BouttonDE As System.Windows.Forms.Button
     Friend WithEvents Label4info As System.Windows.Forms.Label
     Friend WithEvents BouttonFR As System.Windows.Forms.Button
@@ -105,5 +105,46 @@ Partial Public Class frmMain
     Private _PointDepartDeplacement As Point  ' point qui mémorise le coin supérieur gauche de l'image d'un membre pour le redéplacer lorsque le déplacement est annulé - ESC -
 
 #End Region
+
+    ''' <summary>
+    ''' Sends the text, as ASCII, to the chronoprinter over the open TCP connection; with none open
+    ''' it sends nothing.
+    ''' </summary>
+    Public Sub EnvoyerDonnees(ByVal texte As String)
+        If _MonClientTcp Is Nothing OrElse Not _MonClientTcp.Connected Then Exit Sub
+        Dim octets As Byte() = Encoding.ASCII.GetBytes(texte)
+        _MonClientTcp.GetStream().Write(octets, 0, octets.Length)
+    End Sub
+
+    Private Sub saveJPEG_Click(sender As Object, e As EventArgs)
+        PrendrePhoto(PitIn, "Cam1")
+    End Sub
+
+    ''' <summary>
+    ''' Saves the camera's current picture as a JPEG in the image folder and shows it in LastPicBox.
+    ''' </summary>
+    Private Sub PrendrePhoto(ByVal camera As AxAxisMediaControl, ByVal nomCamera As String)
+        If Not IO.Directory.Exists(Label4FolderImg.Text) Then
+            MsgBox("The image folder doesn't exist: " & Label4FolderImg.Text, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        Dim fichier As String = Label4FolderImg.Text & "\" & "ID-Vision " & nomCamera & DateTime.Now.ToString("_yyyy-MM-dd_HH-mm-ss-fff") & ".jpg"
+        Try
+            camera.SaveCurrentImage(0, fichier)
+        Catch ex As Exception
+            MsgBox("No picture from " & nomCamera & ": " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
+        LastPicBox.Image = ChargerImage(fichier)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a picture without keeping its file locked.
+    ''' </summary>
+    Private Function ChargerImage(ByVal fichier As String) As Image
+        Using flux As New IO.MemoryStream(IO.File.ReadAllBytes(fichier))
+            Return New Bitmap(Image.FromStream(flux))
+        End Using
+    End Function
 
 End Class
