@@ -84,7 +84,7 @@ Partial Public Class frmMain
     ''' BeginInvoke before it reaches a control.
     ''' </summary>
     Dim _ThreadReception As Thread    ' Thread d'attente de Réception des données
-    Dim _Buffer As StringBuilder    ' Buffer permettant de gérer les réceptions sous plusieurs trames
+    Dim _Buffer As New StringBuilder    ' Buffer permettant de gérer les réceptions sous plusieurs trames
 
 
     ' variables visionneuse d'images
@@ -114,6 +114,128 @@ Partial Public Class frmMain
         If _MonClientTcp Is Nothing OrElse Not _MonClientTcp.Connected Then Exit Sub
         Dim octets As Byte() = Encoding.ASCII.GetBytes(texte)
         _MonClientTcp.GetStream().Write(octets, 0, octets.Length)
+    End Sub
+
+    Private Sub RadioBEth_CheckedChanged(sender As Object, e As EventArgs) Handles RadioBEth.CheckedChanged
+        EthParam.Enabled = RadioBEth.Checked
+    End Sub
+
+    Private Sub RadioBserial_CheckedChanged(sender As Object, e As EventArgs) Handles RadioBserial.CheckedChanged
+        SerialParam.Enabled = RadioBserial.Checked
+        If Not RadioBserial.Checked Then Exit Sub
+        myPort = SerialPort.GetPortNames()
+        cmbPort.Items.Clear()
+        cmbPort.Items.AddRange(myPort)
+        cmbBaud.Items.Clear()
+        cmbBaud.Items.AddRange(New Object() {"2400", "4800", "9600", "19200", "38400", "57600"})
+        cmbBaud.SelectedItem = "9600"
+    End Sub
+
+    Private Sub btOuvrirConnexionTcp_Click(sender As Object, e As EventArgs) Handles btOuvrirConnexionTcp.Click
+        If _MonClientTcp IsNot Nothing Then Exit Sub
+        Dim client As New TcpClient()
+        Try
+            client.Connect(txtAdresseCp540.Text, CInt(txtportCP540.Text))
+        Catch ex As Exception
+            client.Close()
+            MsgBox("No connection to the CP540: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
+        _MonClientTcp = client
+        _ThreadReception = New Thread(Sub() ReceptionTcp(client)) With {.IsBackground = True}
+        _ThreadReception.Start()
+        FormCP540Eth.Show()
+    End Sub
+
+    Private Sub btDeconnecterTcp_Click(sender As Object, e As EventArgs) Handles btDeconnecterTcp.Click
+        If _MonClientTcp IsNot Nothing Then _MonClientTcp.Close()
+        _MonClientTcp = Nothing
+        FormCP540Eth.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs on _ThreadReception until the connection closes.
+    ''' </summary>
+    Private Sub ReceptionTcp(ByVal client As TcpClient)
+        Dim octets(1023) As Byte
+        Try
+            Dim lus As Integer = client.GetStream().Read(octets, 0, octets.Length)
+            While lus > 0
+                BeginInvoke(New Action(Of String)(AddressOf DonneesRecues), Encoding.ASCII.GetString(octets, 0, lus))
+                lus = client.GetStream().Read(octets, 0, octets.Length)
+            End While
+        Catch ex As Exception
+            ' The connection was closed.
+        End Try
+    End Sub
+
+    Private Sub btnConnect_Click(sender As Object, e As EventArgs) Handles btnConnect.Click
+        If SerialPort1.IsOpen Then Exit Sub
+        Try
+            SerialPort1.PortName = cmbPort.Text
+            SerialPort1.BaudRate = CInt(cmbBaud.Text)
+            SerialPort1.Open()
+        Catch ex As Exception
+            SerialPort1.Close()
+            MsgBox("The serial port could not be opened: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
+        SerialControlForm.Show()
+    End Sub
+
+    Private Sub btnDisconnect_Click(sender As Object, e As EventArgs) Handles btnDisconnect.Click
+        SerialPort1.Close()
+        SerialControlForm.Close()
+    End Sub
+
+    Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
+        BeginInvoke(New Action(Of String)(AddressOf DonneesRecues), SerialPort1.ReadExisting())
+    End Sub
+
+    Private Sub UDPconnect_Click(sender As Object, e As EventArgs) Handles UDPconnect.Click
+        If _MonClientUdp IsNot Nothing Then Exit Sub
+        Dim expediteur As Net.IPAddress
+        Dim client As UdpClient
+        Try
+            expediteur = Net.IPAddress.Parse(textAdresseSyvivex.Text)
+            client = New UdpClient(CInt(txtportTHbC.Text))
+        Catch ex As Exception
+            MsgBox("The decoder's datagrams can't be received: " & ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
+        _MonClientUdp = client
+        _ThreadReception = New Thread(Sub() ReceptionUdp(client, expediteur)) With {.IsBackground = True}
+        _ThreadReception.Start()
+    End Sub
+
+    Private Sub UDPdisconnect_Click(sender As Object, e As EventArgs) Handles UDPdisconnect.Click
+        If _MonClientUdp IsNot Nothing Then _MonClientUdp.Close()
+        _MonClientUdp = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Hands on each datagram from the decoder's address, as one line, until the client closes.
+    ''' </summary>
+    Private Sub ReceptionUdp(ByVal client As UdpClient, ByVal adresse As Net.IPAddress)
+        Dim expediteur As Net.IPEndPoint = Nothing
+        Try
+            Do
+                Dim datagramme As Byte() = client.Receive(expediteur)
+                If expediteur.Address.Equals(adresse) Then
+                    BeginInvoke(New Action(Of String)(AddressOf DonneesRecues), Encoding.ASCII.GetString(datagramme).TrimEnd(ChrW(13), ChrW(10)) & vbLf)
+                End If
+            Loop
+        Catch ex As Exception
+            ' The client was closed.
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs on the form's thread with what a connection received.
+    ''' </summary>
+    Private Sub DonneesRecues(ByVal texte As String)
+        rtbReceived.AppendText(texte)
+        _Buffer.Append(texte)
     End Sub
 
     Private Sub saveJPEG_Click(sender As Object, e As EventArgs)

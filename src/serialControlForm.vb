@@ -4,10 +4,16 @@
 Class SerialControlForm
 
     Private Sub closeRun_Click(sender As Object, e As EventArgs) Handles closeRun.Click
-
+        Try
+            frmMain.SerialPort1.Write("#WC001" & Chr(10) & Chr(13))
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub openRun_Click(sender As Object, e As EventArgs) Handles openRun.Click
-
+        Try
+            frmMain.SerialPort1.Write("#WC002" & Chr(10) & Chr(13))
+        Catch ex As Exception
+        End Try
     End Sub
 End Class

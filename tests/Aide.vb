@@ -8,7 +8,12 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Aide
 
+    ''' <summary>
+    ''' The main form, shown as the program shows it, so that its window takes what the
+    ''' reception threads hand on.
+    ''' </summary>
     Function FormPrincipale() As IPCammanager.frmMain
+        IPCammanager.My.MyProject.Forms.frmMain.Show()
         Return IPCammanager.My.MyProject.Forms.frmMain
     End Function
 
