@@ -269,4 +269,67 @@ Partial Public Class frmMain
         End Using
     End Function
 
+    Private Sub ButtonIMGFolder_Click(sender As Object, e As EventArgs) Handles ButtonIMGFolder.Click
+        ChoisirDossier(Label4FolderImg)
+    End Sub
+
+    Private Sub ButtonVIDEOFolder_Click(sender As Object, e As EventArgs) Handles ButtonVIDEOFolder.Click
+        ChoisirDossier(Label4FolderVideos)
+    End Sub
+
+    ''' <summary>
+    ''' Lets the user choose a folder and puts it into the label; a cancelled choice changes nothing.
+    ''' </summary>
+    Private Sub ChoisirDossier(ByVal etiquette As Label)
+        Using dialogue As New FolderBrowserDialog
+            If dialogue.ShowDialog() = DialogResult.OK Then etiquette.Text = dialogue.SelectedPath
+        End Using
+    End Sub
+
+    Private Sub Button3folder_Click(sender As Object, e As EventArgs) Handles Button3folder.Click
+        System.Diagnostics.Process.Start("explorer.exe", Label4FolderImg.Text)
+    End Sub
+
+    Private Sub ButtonSuivant_Click(sender As Object, e As EventArgs) Handles ButtonSuivant.Click
+        AfficherImage(position + 1)
+    End Sub
+
+    Private Sub ButtonPrecedent_Click(sender As Object, e As EventArgs) Handles ButtonPrecedent.Click
+        AfficherImage(position - 1)
+    End Sub
+
+    Private Sub TabPage2_Click(sender As Object, e As EventArgs) Handles TabPage2.Click
+        AfficherImage(position)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the image folder again and shows in PictureBox1 the picture at the place asked for,
+    ''' kept between the first and the last.
+    ''' </summary>
+    Private Sub AfficherImage(ByVal nouvellePosition As Integer)
+        If IO.Directory.Exists(Label4FolderImg.Text) Then
+            images = IO.Directory.GetFiles(Label4FolderImg.Text, "*.jpg")
+        Else
+            images = New String() {}
+        End If
+        Array.Sort(images)
+        If images.Length = 0 Then
+            position = 0
+            FichierImageOuvert = Nothing
+            PictureBox1.Image = Nothing
+            Exit Sub
+        End If
+        position = Math.Max(0, Math.Min(nouvellePosition, images.Length - 1))
+        FichierImageOuvert = images(position)
+        PictureBox1.Image = ChargerImage(FichierImageOuvert)
+    End Sub
+
+    Private Sub ButtonHelp_Click(sender As Object, e As EventArgs) Handles ButtonHelp.Click
+        MsgBox(My.Resources.lang.instructionchannel, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ButtonInfo_Click(sender As Object, e As EventArgs) Handles ButtonInfo.Click
+        MsgBox(My.Application.Info.Title & "  v." & My.Application.Info.Version.ToString(3), MsgBoxStyle.Information)
+    End Sub
+
 End Class

@@ -53,21 +53,34 @@ Friend Module Aide
     ''' Runs the action, closing each message box that it shows; returns how many it closed.
     ''' </summary>
     Function FermerMessages(ByVal action As Action) As Integer
-        Dim fermes As Integer = 0
+        Return Repondre(action,
+            Function(dialogue)
+                dialogue.Close()
+                Return True
+            End Function)
+    End Function
+
+    ''' <summary>
+    ''' Runs the action and answers each dialog box that it shows, as the user would, through the
+    ''' answer given, which tells whether the box was ready for it; returns how many it answered.
+    ''' </summary>
+    Function Repondre(ByVal action As Action, ByVal reponse As Func(Of Form, Boolean)) As Integer
+        Dim repondus As Integer = 0
         Using minuterie As New Timer With {.Interval = 100}
             AddHandler minuterie.Tick,
                 Sub()
                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        If f.GetType().FullName.Contains("MessageBox") Then
-                            f.Close()
-                            fermes += 1
-                        End If
+                        If f.GetType().Assembly Is GetType(Form).Assembly AndAlso f.Visible AndAlso reponse(f) Then repondus += 1
                     Next
                 End Sub
             minuterie.Start()
             action()
         End Using
-        Return fermes
+        Return repondus
+    End Function
+
+    Function Controles(Of T As Control)(ByVal parent As Control) As IEnumerable(Of T)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) Controles(Of T)(c)).Concat(parent.Controls.OfType(Of T)())
     End Function
 
     Function DossierTemporaire() As String
