@@ -236,6 +236,7 @@ Partial Public Class frmMain
     Private Sub DonneesRecues(ByVal texte As String)
         rtbReceived.AppendText(texte)
         _Buffer.Append(texte)
+        TraiterMessages()
     End Sub
 
     Private Sub saveJPEG_Click(sender As Object, e As EventArgs)
@@ -330,6 +331,114 @@ Partial Public Class frmMain
 
     Private Sub ButtonInfo_Click(sender As Object, e As EventArgs) Handles ButtonInfo.Click
         MsgBox(My.Application.Info.Title & "  v." & My.Application.Info.Version.ToString(3), MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ConnectCam1_Click(sender As Object, e As EventArgs) Handles ConnectCam1.Click
+        If JouerCamera(MediaPreview, txtAdresseCamera.Text) Then JouerCamera(PitIn, txtAdresseCamera.Text)
+    End Sub
+
+    Private Sub DisconnectCam1_Click(sender As Object, e As EventArgs) Handles DisconnectCam1.Click
+        MediaPreview.Stop()
+        PitIn.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' ButtonUNLOCK covers this button: camera 2 is a locked feature.
+    ''' </summary>
+    Private Sub ConnectCam2_Click(sender As Object, e As EventArgs) Handles ConnectCam2.Click
+        If Not JouerCamera(Cam2.PitOut, txtAdressecam2.Text) Then Exit Sub
+        Dim ecran As Screen = Screen.PrimaryScreen
+        If ComboBScreen.SelectedIndex >= 0 AndAlso ComboBScreen.SelectedIndex < Screen.AllScreens.Length Then
+            ecran = Screen.AllScreens(ComboBScreen.SelectedIndex)
+        End If
+        Cam2.StartPosition = FormStartPosition.Manual
+        Cam2.Location = ecran.WorkingArea.Location
+        Cam2.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Plays the camera at the address in the viewer; an empty address plays nothing.
+    ''' </summary>
+    Private Function JouerCamera(ByVal camera As AxAxisMediaControl, ByVal adresse As String) As Boolean
+        If adresse.Trim() = "" Then
+            MsgBox("Type the camera's address.", MsgBoxStyle.Exclamation)
+            Return False
+        End If
+        camera.MediaURL = "http://" & adresse.Trim() & "/axis-cgi/mjpg/video.cgi"
+        camera.Play()
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Takes each whole message out of _Buffer: a message ends at CR or LF, and one cut across
+    ''' frames waits there for its end.
+    ''' </summary>
+    Private Sub TraiterMessages()
+        Dim texte As String = _Buffer.ToString()
+        Dim fin As Integer = texte.LastIndexOfAny(New Char() {ChrW(13), ChrW(10)})
+        If fin < 0 Then Exit Sub
+        _Buffer.Remove(0, fin + 1)
+        For Each message As String In texte.Substring(0, fin).Split(New Char() {ChrW(13), ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+            Dim canal As Integer = CanalImpulsion(message.Trim())
+            If canal > 0 Then Impulsion(canal)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The channel of an impulse: a CP540 line "TN 0003 0001 04 ..." (its fourth field, "01" or the
+    ''' manual key "M1" being channel 1), or a THbC passing "&lt;STA ...&gt;" (STA 1, BOX 2, MAN 3,
+    ''' B01 4, B02 5...). Any other message gives 0.
+    ''' </summary>
+    Private Shared Function CanalImpulsion(ByVal message As String) As Integer
+        Dim numero As Integer
+        If message.StartsWith("TN") Then
+            Dim champs As String() = message.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+            If champs.Length >= 4 AndAlso Integer.TryParse(champs(3).TrimStart("M"c), numero) Then Return numero
+        ElseIf message.StartsWith("<") Then
+            Dim nom As String = message.Substring(1).Split(" "c, ">"c)(0)
+            Select Case nom
+                Case "STA" : Return 1
+                Case "BOX" : Return 2
+                Case "MAN" : Return 3
+            End Select
+            If nom.StartsWith("B") AndAlso Integer.TryParse(nom.Substring(1), numero) Then Return numero + 3
+        End If
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Takes the pictures of the cameras whose trigger channel is the impulse's, and starts camera
+    ''' 1's automatic recording.
+    ''' </summary>
+    Private Sub Impulsion(ByVal canal As Integer)
+        If canal = NumericUpDown1.Value Then
+            saveJPEG_Click(Me, EventArgs.Empty)
+            If CheckBoxREC.Checked AndAlso Not Timer1.Enabled Then
+                Dim LabelREC As String = "ID-Vision Cam1" + DateTime.Now.ToString("_yyyy-MM-dd_HH-mm-ss")
+                Try
+                    PitIn.StartRecordMedia(Label4FolderVideos.Text & "\" & LabelREC & ".asf", 8, "0")
+                    _DebutEnregistrement = DateTime.Now
+                    Timer1.Start()
+                Catch ex As Exception
+                    MsgBox("No recording from Cam1: " & ex.Message, MsgBoxStyle.Exclamation)
+                End Try
+            End If
+        End If
+        If canal = NumericUpDown2.Value AndAlso Application.OpenForms.OfType(Of Cam2)().Any() Then
+            PrendrePhoto(Cam2.PitOut, "Cam2")
+        End If
+    End Sub
+
+    Private _DebutEnregistrement As Date
+
+    ''' <summary>
+    ''' Stops camera 1's automatic recording once NumericUpDown3's seconds have passed.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If (DateTime.Now - _DebutEnregistrement).TotalSeconds >= NumericUpDown3.Value Then
+            PitIn.StopRecordMedia()
+            Timer1.Stop()
+        End If
     End Sub
 
 End Class

@@ -73,22 +73,34 @@ Public Class ConnexionsTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub LeDecodeurUdpNeRecoitQueSonAdresse()
+    ''' <summary>
+    ''' Makes the main form listen to a THbC decoder at 127.0.0.1 on a free port, and gives the port.
+    ''' </summary>
+    Friend Shared Function EcouterDecodeur(ByVal frm As IPCammanager.frmMain) As Integer
         Dim libre As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
         Dim port As Integer = CType(libre.Client.LocalEndPoint, IPEndPoint).Port
         libre.Close()
+        frm.textAdresseSyvivex.Text = "127.0.0.1"
+        frm.txtportTHbC.Text = port.ToString()
+        Cliquer(frm.UDPconnect)
+        Return port
+    End Function
+
+    Friend Shared Sub EnvoyerDatagramme(ByVal decodeur As UdpClient, ByVal port As Integer, ByVal texte As String)
+        decodeur.Send(Text.Encoding.ASCII.GetBytes(texte), texte.Length, "127.0.0.1", port)
+    End Sub
+
+    <Fact>
+    Public Sub LeDecodeurUdpNeRecoitQueSonAdresse()
         Try
             Dim frm As IPCammanager.frmMain = FormPrincipale()
-            frm.textAdresseSyvivex.Text = "127.0.0.1"
-            frm.txtportTHbC.Text = port.ToString()
-            Cliquer(frm.UDPconnect)
+            Dim port As Integer = EcouterDecodeur(frm)
             Using autre As New UdpClient(New IPEndPoint(IPAddress.Parse("127.0.0.2"), 0)), decodeur As New UdpClient()
-                autre.Send(Text.Encoding.ASCII.GetBytes("<MAN autre>"), 11, "127.0.0.1", port)
-                decodeur.Send(Text.Encoding.ASCII.GetBytes("<STA 000255>"), 12, "127.0.0.1", port)
+                EnvoyerDatagramme(autre, port, "<MAN autre>")
+                EnvoyerDatagramme(decodeur, port, "<STA 000255>")
                 Assert.True(Attendre(Function() frm.rtbReceived.Text.Contains("<STA 000255>")))
                 Cliquer(frm.UDPdisconnect)
-                decodeur.Send(Text.Encoding.ASCII.GetBytes("<BOX apres>"), 11, "127.0.0.1", port)
+                EnvoyerDatagramme(decodeur, port, "<BOX apres>")
                 Attendre(Function() False, 1)
                 Assert.DoesNotContain("autre", frm.rtbReceived.Text)
                 Assert.DoesNotContain("apres", frm.rtbReceived.Text)
