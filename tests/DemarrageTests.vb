@@ -66,7 +66,6 @@ Public Class DemarrageTests
             Using photo As Image = Image.FromFile(photos(0))
                 Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, photo.RawFormat.Guid)
             End Using
-            IO.File.Delete(photos(1))
         Finally
             IO.Directory.Delete(dossier, True)
             ToutFermer()
