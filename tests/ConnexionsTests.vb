@@ -6,7 +6,7 @@ Imports System.Net.Sockets
 ''' </summary>
 Public Class ConnexionsTests
 
-    Private Shared Function Lire(ByVal cp540 As TcpClient, ByVal longueur As Integer) As String
+    Friend Shared Function Lire(ByVal cp540 As TcpClient, ByVal longueur As Integer) As String
         Dim octets(longueur - 1) As Byte
         Dim lus As Integer = 0
         cp540.ReceiveTimeout = 5000

@@ -34,13 +34,7 @@ Public Class DemarrageTests
             frm._MonClientTcp = New Net.Sockets.TcpClient("127.0.0.1", CType(ecoute.LocalEndpoint, Net.IPEndPoint).Port)
             Using recu As Net.Sockets.TcpClient = ecoute.AcceptTcpClient()
                 frm.EnvoyerDonnees("#WC002" & Chr(10) & Chr(13))
-                Dim octets(7) As Byte
-                Dim lus As Integer = 0
-                recu.ReceiveTimeout = 5000
-                While lus < 8
-                    lus += recu.GetStream().Read(octets, lus, 8 - lus)
-                End While
-                Assert.Equal("#WC002" & Chr(10) & Chr(13), Text.Encoding.ASCII.GetString(octets))
+                Assert.Equal("#WC002" & Chr(10) & Chr(13), ConnexionsTests.Lire(recu, 8))
             End Using
             frm._MonClientTcp.Close()
         Finally
