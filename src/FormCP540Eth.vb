@@ -16,9 +16,9 @@ Public Class FormCP540Eth
 
     Private Sub openRunEth_Click(sender As Object, e As EventArgs) Handles openRunEth.Click
         Try
-            ' A failed send is discarded silently, and the button gives no feedback either way.
             frmMain.EnvoyerDonnees("#WC002" & Chr(10) & Chr(13))
         Catch ex As Exception
+            MsgBox("The run was not opened: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -26,6 +26,7 @@ Public Class FormCP540Eth
         Try
             frmMain.EnvoyerDonnees("#WC001" & Chr(10) & Chr(13))
         Catch ex As Exception
+            MsgBox("The run was not closed: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -33,15 +34,18 @@ Public Class FormCP540Eth
         ' The hidden Labeli1 holds this input's state as "0" or "1" and starts at "0", so the
         ' first click sends 1 and shows the open image. This is the panel's own record and is
         ' never read back from the printer.
-        If Labeli1.Text = 0 Then
-            frmMain.EnvoyerDonnees("#WP 006 01 1" & Chr(10) & Chr(13))
-            PictureBoxLOCK1.Image = My.Resources.open
-            Labeli1.Text = 1
-        Else
-            frmMain.EnvoyerDonnees("#WP 006 01 0" & Chr(10) & Chr(13))
-            PictureBoxLOCK1.Image = My.Resources.closed
-            Labeli1.Text = 0
-        End If
+        Try
+            If Labeli1.Text = 0 Then
+                frmMain.EnvoyerDonnees("#WP 006 01 1" & Chr(10) & Chr(13))
+                PictureBoxLOCK1.Image = My.Resources.open
+                Labeli1.Text = 1
+            Else
+                frmMain.EnvoyerDonnees("#WP 006 01 0" & Chr(10) & Chr(13))
+                PictureBoxLOCK1.Image = My.Resources.closed
+                Labeli1.Text = 0
+            End If
+        Catch ex As Exception
+        End Try
 
     End Sub
 

@@ -108,10 +108,10 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Sends the text, as ASCII, to the chronoprinter over the open TCP connection; with none open
-    ''' it sends nothing.
+    ''' it throws InvalidOperationException.
     ''' </summary>
     Public Sub EnvoyerDonnees(ByVal texte As String)
-        If _MonClientTcp Is Nothing OrElse Not _MonClientTcp.Connected Then Exit Sub
+        If _MonClientTcp Is Nothing OrElse Not _MonClientTcp.Connected Then Throw New InvalidOperationException("The CP540 is not connected.")
         Dim octets As Byte() = Encoding.ASCII.GetBytes(texte)
         _MonClientTcp.GetStream().Write(octets, 0, octets.Length)
     End Sub

@@ -7,6 +7,7 @@ Class SerialControlForm
         Try
             frmMain.SerialPort1.Write("#WC001" & Chr(10) & Chr(13))
         Catch ex As Exception
+            MsgBox("The run was not closed: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -14,6 +15,7 @@ Class SerialControlForm
         Try
             frmMain.SerialPort1.Write("#WC002" & Chr(10) & Chr(13))
         Catch ex As Exception
+            MsgBox("The run was not opened: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 End Class

@@ -56,6 +56,27 @@ Public Class ConnexionsTests
     End Sub
 
     <Fact>
+    Public Sub UneConnexionPerdueLaisseLePanneauOuvertEtSonEtat()
+        Dim ecoute As New TcpListener(IPAddress.Loopback, 0)
+        ecoute.Start()
+        Try
+            Dim frm As IPCammanager.frmMain = FormPrincipale()
+            Dim panneau As IPCammanager.FormCP540Eth = IPCammanager.My.MyProject.Forms.FormCP540Eth
+            ConnecterCP540(frm, ecoute).Close()
+            Assert.True(Attendre(Function()
+                                     Cliquer(panneau.closeIn1)
+                                     Return Not frm._MonClientTcp.Connected
+                                 End Function))
+            Dim etat As String = panneau.Labeli1.Text
+            Cliquer(panneau.closeIn1)
+            Assert.Equal(etat, panneau.Labeli1.Text)
+        Finally
+            ecoute.Stop()
+            ToutFermer()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UnPortRefuseNeLaissePasDeConnexion()
         Dim ecoute As New TcpListener(IPAddress.Loopback, 0)
         ecoute.Start()
@@ -135,8 +156,8 @@ Public Class ConnexionsTests
             frm.cmbPort.Text = "/dev/ttyABSENT"
             Assert.Equal(1, FermerMessages(Sub() Cliquer(frm.btnConnect)))
             Assert.False(frm.SerialPort1.IsOpen)
-            Cliquer(IPCammanager.My.MyProject.Forms.SerialControlForm.openRun)
-            Cliquer(IPCammanager.My.MyProject.Forms.SerialControlForm.closeRun)
+            Assert.Equal(1, FermerMessages(Sub() Cliquer(IPCammanager.My.MyProject.Forms.SerialControlForm.openRun)))
+            Assert.Equal(1, FermerMessages(Sub() Cliquer(IPCammanager.My.MyProject.Forms.SerialControlForm.closeRun)))
         Finally
             ToutFermer()
         End Try

@@ -25,12 +25,12 @@ Public Class DemarrageTests
     End Function
 
     <Fact>
-    Public Sub EnvoyerDonneesEcritSurLaConnexionEtRienSansElle()
+    Public Sub EnvoyerDonneesEcritSurLaConnexionEtEchoueSansElle()
         Dim ecoute As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         ecoute.Start()
         Try
             Dim frm As IPCammanager.frmMain = FormPrincipale()
-            frm.EnvoyerDonnees("#WC002")
+            Assert.Throws(Of InvalidOperationException)(Sub() frm.EnvoyerDonnees("#WC002"))
             frm._MonClientTcp = New Net.Sockets.TcpClient("127.0.0.1", CType(ecoute.LocalEndpoint, Net.IPEndPoint).Port)
             Using recu As Net.Sockets.TcpClient = ecoute.AcceptTcpClient()
                 frm.EnvoyerDonnees("#WC002" & Chr(10) & Chr(13))
