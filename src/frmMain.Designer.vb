@@ -8,7 +8,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
-        Dim btns As System.Windows.Forms.Button
+        Dim BTsaveJPEG As System.Windows.Forms.Button
         Me.Label1COM = New System.Windows.Forms.Label()
         Me.Label2Bds = New System.Windows.Forms.Label()
         Me.cmbPort = New System.Windows.Forms.ComboBox()
@@ -121,7 +121,7 @@ Partial Class frmMain
         Me.TimerREC = New System.Windows.Forms.Timer(Me.components)
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
-        btns = New System.Windows.Forms.Button()
+        BTsaveJPEG = New System.Windows.Forms.Button()
         CType(Me.LastPicBox, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabControl1.SuspendLayout()
@@ -155,23 +155,23 @@ Partial Class frmMain
         CType(Me.cameraPreV, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'btns
+        'BTsaveJPEG
         '
-        btns.BackColor = System.Drawing.Color.Transparent
-        btns.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        btns.FlatAppearance.BorderSize = 0
-        btns.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        btns.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
-        btns.Image = My.Resources.Resources.pudding_camera_icone_copie1
-        btns.ImageAlign = System.Drawing.ContentAlignment.TopRight
-        btns.Location = New System.Drawing.Point(8, 12)
-        btns.Name = "BTsaveJPEG"
-        btns.Size = New System.Drawing.Size(103, 36)
-        btns.TabIndex = 9
-        btns.Text = "Snapshot"
-        btns.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        btns.UseVisualStyleBackColor = False
-        AddHandler btns.Click, AddressOf Me.saveJPEG_Click
+        BTsaveJPEG.BackColor = System.Drawing.Color.Transparent
+        BTsaveJPEG.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        BTsaveJPEG.FlatAppearance.BorderSize = 0
+        BTsaveJPEG.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        BTsaveJPEG.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
+        BTsaveJPEG.Image = My.Resources.Resources.pudding_camera_icone_copie1
+        BTsaveJPEG.ImageAlign = System.Drawing.ContentAlignment.TopRight
+        BTsaveJPEG.Location = New System.Drawing.Point(8, 12)
+        BTsaveJPEG.Name = "BTsaveJPEG"
+        BTsaveJPEG.Size = New System.Drawing.Size(103, 36)
+        BTsaveJPEG.TabIndex = 9
+        BTsaveJPEG.Text = "Snapshot"
+        BTsaveJPEG.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        BTsaveJPEG.UseVisualStyleBackColor = False
+        AddHandler BTsaveJPEG.Click, AddressOf Me.saveJPEG_Click
         '
         'Label1COM
         '
@@ -1309,7 +1309,7 @@ Partial Class frmMain
         Me.GroupBox1.Controls.Add(Me.ButtonStopREC)
         Me.GroupBox1.Controls.Add(Me.ButtonStartREC)
         Me.GroupBox1.Controls.Add(Me.Button3folder)
-        Me.GroupBox1.Controls.Add(btns)
+        Me.GroupBox1.Controls.Add(BTsaveJPEG)
         Me.GroupBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.ForeColor = System.Drawing.Color.White
         Me.GroupBox1.Location = New System.Drawing.Point(411, 612)
