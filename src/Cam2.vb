@@ -5,14 +5,13 @@ Public Class Cam2
     End Sub
 
     Private Sub ButtonStartREC_Click(sender As System.Object, e As System.EventArgs) Handles ButtonStartREC.Click
-        ' This local LabelREC hides the label control and holds only the file name; two starts
-        ' within one second give the same name.
-        Dim LabelREC As String = "ID-Vision Cam2" + DateTime.Now.ToString("_yyyy-MM-dd_HH-mm-ss")
-        PitOut.StartRecordMedia(frmMain.Label4FolderVideos.Text & "\" & LabelREC & ".asf", 8, "0")
+        ' The name holds the time to the second, so two starts within one second give the same name.
+        Dim nomFichier As String = "ID-Vision Cam2" + DateTime.Now.ToString("_yyyy-MM-dd_HH-mm-ss")
+        PitOut.StartRecordMedia(frmMain.Label4FolderVideos.Text & "\" & nomFichier & ".asf", 8, "0")
         Me.TimerREC2.Start()
     End Sub
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles TimerREC2.Tick
+    Private Sub TimerREC2_Tick(sender As System.Object, e As System.EventArgs) Handles TimerREC2.Tick
         If LabelREC.Text = "" Then
             LabelREC.Text = "Recording..."
         ElseIf LabelREC.Text = "Recording..." Then

@@ -115,14 +115,14 @@ Public Class FormCP540Eth
     ''' This handles Click, not CheckedChanged, so the command is sent on every click, even when
     ''' this split group is already selected.
     ''' </summary>
-    Private Sub SetSplit14_CheckedChanged(sender As Object, e As EventArgs) Handles SetSplit14.Click
+    Private Sub SetSplit14_Click(sender As Object, e As EventArgs) Handles SetSplit14.Click
         Try
             frmMain.EnvoyerDonnees("#WC 003 09" & Chr(10) & Chr(13))
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub SetSplit58_CheckedChanged(sender As Object, e As EventArgs) Handles SetSplit58.Click
+    Private Sub SetSplit58_Click(sender As Object, e As EventArgs) Handles SetSplit58.Click
         Try
             frmMain.EnvoyerDonnees("#WC 003 10" & Chr(10) & Chr(13))
         Catch ex As Exception
@@ -143,7 +143,7 @@ Public Class FormCP540Eth
         End Try
     End Sub
 
-    Private Sub SetSplit58_CheckedChanged_1(sender As Object, e As EventArgs) Handles SetSplit58.CheckedChanged
+    Private Sub SetSplit58_CheckedChanged(sender As Object, e As EventArgs) Handles SetSplit58.CheckedChanged
 
     End Sub
 

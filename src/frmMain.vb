@@ -414,9 +414,9 @@ Partial Public Class frmMain
         If canal = NumericUpDown1.Value Then
             saveJPEG_Click(Me, EventArgs.Empty)
             If CheckBoxREC.Checked AndAlso Not Timer1.Enabled Then
-                Dim LabelREC As String = "ID-Vision Cam1" + DateTime.Now.ToString("_yyyy-MM-dd_HH-mm-ss")
+                Dim nomFichier As String = "ID-Vision Cam1" + DateTime.Now.ToString("_yyyy-MM-dd_HH-mm-ss")
                 Try
-                    PitIn.StartRecordMedia(Label4FolderVideos.Text & "\" & LabelREC & ".asf", 8, "0")
+                    PitIn.StartRecordMedia(Label4FolderVideos.Text & "\" & nomFichier & ".asf", 8, "0")
                     _DebutEnregistrement = DateTime.Now
                     Timer1.Start()
                 Catch ex As Exception
