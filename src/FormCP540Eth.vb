@@ -10,13 +10,13 @@ Public Class FormCP540Eth
     Public _MonClientTcp As TcpClient
 
     Private Sub FormCP540Eth_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        frmMain.EnvoyerDonnees("#PL ID-Vision CONNECTED" & Chr(10) & Chr(13))
+        frmMain.EnvoyerDonnees("#PL ID-Vision CONNECTED" & vbLf & vbCr)
         TimerPCTime.Start()
     End Sub
 
     Private Sub openRunEth_Click(sender As Object, e As EventArgs) Handles openRunEth.Click
         Try
-            frmMain.EnvoyerDonnees("#WC002" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC002" & vbLf & vbCr)
         Catch ex As Exception
             MsgBox("The run was not opened: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -24,7 +24,7 @@ Public Class FormCP540Eth
 
     Private Sub closeRunEth_Click(sender As Object, e As EventArgs) Handles closeRunEth.Click
         Try
-            frmMain.EnvoyerDonnees("#WC001" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC001" & vbLf & vbCr)
         Catch ex As Exception
             MsgBox("The run was not closed: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -36,11 +36,11 @@ Public Class FormCP540Eth
         ' never read back from the printer.
         Try
             If Labeli1.Text = 0 Then
-                frmMain.EnvoyerDonnees("#WP 006 01 1" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 01 1" & vbLf & vbCr)
                 PictureBoxLOCK1.Image = My.Resources.open
                 Labeli1.Text = 1
             Else
-                frmMain.EnvoyerDonnees("#WP 006 01 0" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 01 0" & vbLf & vbCr)
                 PictureBoxLOCK1.Image = My.Resources.closed
                 Labeli1.Text = 0
             End If
@@ -54,11 +54,11 @@ Public Class FormCP540Eth
             ' The label is set only after the send, so a send that throws leaves the state
             ' unchanged and the error is ignored.
             If Labeli2.Text = 0 Then
-                frmMain.EnvoyerDonnees("#WP 006 02 1" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 02 1" & vbLf & vbCr)
                 PictureBoxLOCK2.Image = My.Resources.open
                 Labeli2.Text = 1
             Else
-                frmMain.EnvoyerDonnees("#WP 006 02 0" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 02 0" & vbLf & vbCr)
                 PictureBoxLOCK2.Image = My.Resources.closed
                 Labeli2.Text = 0
             End If
@@ -69,11 +69,11 @@ Public Class FormCP540Eth
     Private Sub closeIn3_Click(sender As Object, e As EventArgs) Handles closeIn3.Click
         Try
             If Labeli3.Text = 0 Then
-                frmMain.EnvoyerDonnees("#WP 006 03 1" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 03 1" & vbLf & vbCr)
                 PictureBoxLOCK3.Image = My.Resources.open
                 Labeli3.Text = 1
             Else
-                frmMain.EnvoyerDonnees("#WP 006 03 0" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 03 0" & vbLf & vbCr)
                 PictureBoxLOCK3.Image = My.Resources.closed
                 Labeli3.Text = 0
             End If
@@ -84,11 +84,11 @@ Public Class FormCP540Eth
     Private Sub closeIn4_Click(sender As Object, e As EventArgs) Handles closeIn4.Click
         Try
             If Labeli4.Text = 0 Then
-                frmMain.EnvoyerDonnees("#WP 006 04 1" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 04 1" & vbLf & vbCr)
                 PictureBoxLOCK4.Image = My.Resources.open
                 Labeli4.Text = 1
             Else
-                frmMain.EnvoyerDonnees("#WP 006 04 0" & Chr(10) & Chr(13))
+                frmMain.EnvoyerDonnees("#WP 006 04 0" & vbLf & vbCr)
                 PictureBoxLOCK4.Image = My.Resources.closed
                 Labeli4.Text = 0
             End If
@@ -98,7 +98,7 @@ Public Class FormCP540Eth
 
     Private Sub Manual1_Click(sender As Object, e As EventArgs) Handles Manual1.Click
         Try
-            frmMain.EnvoyerDonnees("#WC 008 01" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC 008 01" & vbLf & vbCr)
         Catch ex As Exception
         End Try
     End Sub
@@ -106,7 +106,7 @@ Public Class FormCP540Eth
 
     Private Sub Manual2_Click(sender As Object, e As EventArgs) Handles Manual2.Click
         Try
-            frmMain.EnvoyerDonnees("#WC 008 02" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC 008 02" & vbLf & vbCr)
         Catch ex As Exception
         End Try
     End Sub
@@ -117,28 +117,28 @@ Public Class FormCP540Eth
     ''' </summary>
     Private Sub SetSplit14_Click(sender As Object, e As EventArgs) Handles SetSplit14.Click
         Try
-            frmMain.EnvoyerDonnees("#WC 003 09" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC 003 09" & vbLf & vbCr)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub SetSplit58_Click(sender As Object, e As EventArgs) Handles SetSplit58.Click
         Try
-            frmMain.EnvoyerDonnees("#WC 003 10" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC 003 10" & vbLf & vbCr)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub Manual3_Click(sender As Object, e As EventArgs) Handles Manual3.Click
         Try
-            frmMain.EnvoyerDonnees("#WC 008 03" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC 008 03" & vbLf & vbCr)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub Manual4_Click(sender As Object, e As EventArgs) Handles Manual4.Click
         Try
-            frmMain.EnvoyerDonnees("#WC 008 04" & Chr(10) & Chr(13))
+            frmMain.EnvoyerDonnees("#WC 008 04" & vbLf & vbCr)
         Catch ex As Exception
         End Try
     End Sub

@@ -222,7 +222,7 @@ Partial Public Class frmMain
             Do
                 Dim datagramme As Byte() = client.Receive(expediteur)
                 If expediteur.Address.Equals(adresse) Then
-                    BeginInvoke(New Action(Of String)(AddressOf DonneesRecues), Encoding.ASCII.GetString(datagramme).TrimEnd(ChrW(13), ChrW(10)) & vbLf)
+                    BeginInvoke(New Action(Of String)(AddressOf DonneesRecues), Encoding.ASCII.GetString(datagramme).TrimEnd(ControlChars.Cr, ControlChars.Lf) & vbLf)
                 End If
             Loop
         Catch ex As Exception
@@ -375,10 +375,10 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub TraiterMessages()
         Dim texte As String = _Buffer.ToString()
-        Dim fin As Integer = texte.LastIndexOfAny(New Char() {ChrW(13), ChrW(10)})
+        Dim fin As Integer = texte.LastIndexOfAny(New Char() {ControlChars.Cr, ControlChars.Lf})
         If fin < 0 Then Exit Sub
         _Buffer.Remove(0, fin + 1)
-        For Each message As String In texte.Substring(0, fin).Split(New Char() {ChrW(13), ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+        For Each message As String In texte.Substring(0, fin).Split(New Char() {ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
             Dim canal As Integer = CanalImpulsion(message.Trim())
             If canal > 0 Then Impulsion(canal)
         Next

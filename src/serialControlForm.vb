@@ -5,7 +5,7 @@ Class SerialControlForm
 
     Private Sub closeRun_Click(sender As Object, e As EventArgs) Handles closeRun.Click
         Try
-            frmMain.SerialPort1.Write("#WC001" & Chr(10) & Chr(13))
+            frmMain.SerialPort1.Write("#WC001" & vbLf & vbCr)
         Catch ex As Exception
             MsgBox("The run was not closed: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -13,7 +13,7 @@ Class SerialControlForm
 
     Private Sub openRun_Click(sender As Object, e As EventArgs) Handles openRun.Click
         Try
-            frmMain.SerialPort1.Write("#WC002" & Chr(10) & Chr(13))
+            frmMain.SerialPort1.Write("#WC002" & vbLf & vbCr)
         Catch ex As Exception
             MsgBox("The run was not opened: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try

@@ -40,11 +40,11 @@ Public Class ConnexionsTests
         Try
             Dim frm As IPCammanager.frmMain = FormPrincipale()
             Using cp540 As TcpClient = ConnecterCP540(frm, ecoute)
-                Assert.Equal("#PL ID-Vision CONNECTED" & Chr(10) & Chr(13), Lire(cp540, 25))
+                Assert.Equal("#PL ID-Vision CONNECTED" & vbLf & vbCr, Lire(cp540, 25))
                 Ecrire(cp540, "TN 0003 0001 02 12:11:03.73200 00000" & vbCr)
                 Assert.True(Attendre(Function() frm.rtbReceived.Text.Contains("TN 0003 0001 02")))
                 Cliquer(IPCammanager.My.MyProject.Forms.FormCP540Eth.closeRunEth)
-                Assert.Equal("#WC001" & Chr(10) & Chr(13), Lire(cp540, 8))
+                Assert.Equal("#WC001" & vbLf & vbCr, Lire(cp540, 8))
                 Cliquer(frm.btDeconnecterTcp)
                 Assert.Equal("", Lire(cp540, 1))
                 Assert.Null(frm._MonClientTcp)

@@ -33,8 +33,8 @@ Public Class DemarrageTests
             Assert.Throws(Of InvalidOperationException)(Sub() frm.EnvoyerDonnees("#WC002"))
             frm._MonClientTcp = New Net.Sockets.TcpClient("127.0.0.1", CType(ecoute.LocalEndpoint, Net.IPEndPoint).Port)
             Using recu As Net.Sockets.TcpClient = ecoute.AcceptTcpClient()
-                frm.EnvoyerDonnees("#WC002" & Chr(10) & Chr(13))
-                Assert.Equal("#WC002" & Chr(10) & Chr(13), ConnexionsTests.Lire(recu, 8))
+                frm.EnvoyerDonnees("#WC002" & vbLf & vbCr)
+                Assert.Equal("#WC002" & vbLf & vbCr, ConnexionsTests.Lire(recu, 8))
             End Using
             frm._MonClientTcp.Close()
         Finally
