@@ -14,20 +14,19 @@ Friend Class BoxingSamples
     ''' </summary>
     ''' <remarks></remarks>
     Public Shared Sub BoxAllPrimitives()
-        Dim boolVal As Boolean = CType(False, Boolean)
-        ' Converting the string "a" to Char takes its first character.
-        Dim charVal As Char = CType("a", Char)
-        Dim byteVal As Byte = CType(0, Byte)
-        Dim sbyteVal As SByte = CType(0, SByte)
-        Dim shortVal As Short = CType(0, Short)
-        Dim ushortVal As UShort = CType(0, UShort)
-        Dim intVal As Integer = CType(0, Integer)
-        Dim uintVal As UInteger = CType(0, UInteger)
-        Dim longVal As Long = CType(0, Long)
-        Dim ulongVal As ULong = CType(0, ULong)
+        Dim boolVal As Boolean = False
+        Dim charVal As Char = "a"c
+        Dim byteVal As Byte = 0
+        Dim sbyteVal As SByte = 0
+        Dim shortVal As Short = 0
+        Dim ushortVal As UShort = 0
+        Dim intVal As Integer = 0
+        Dim uintVal As UInteger = 0
+        Dim longVal As Long = 0
+        Dim ulongVal As ULong = 0
 
-        Dim singleVal As Single = CType(0, Single)
-        Dim doubleVal As Double = CType(0, Double)
+        Dim singleVal As Single = 0
+        Dim doubleVal As Double = 0
 
         Dim intPtrVal As IntPtr = New IntPtr(0)
         Dim uintPtrVal As UIntPtr = New UIntPtr(0UI)

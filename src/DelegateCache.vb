@@ -20,7 +20,7 @@ Friend Class DelegateCache
     ''' 동적메소드 관리자
     ''' </summary>
     ''' <remarks></remarks>
-    Private dynmaticMethodManager As Hashtable
+    Private dynamicMethodManager As Hashtable
 
     ''' <summary>
     ''' 생성자
@@ -31,7 +31,7 @@ Friend Class DelegateCache
         lockObject = New Object
 
         '관리자 생성
-        dynmaticMethodManager = New Hashtable(1000, 0.5F)
+        dynamicMethodManager = New Hashtable(1000, 0.5F)
         ' Both tables start at capacity 1000 with load factor 0.5, and are only read or written
         ' while lockObject is held.
         methodDelegateManager = New Hashtable(1000, 0.5F)
@@ -67,18 +67,18 @@ Friend Class DelegateCache
 
             '동적메소드 구함
             Dim dynamicMethod As DynamicMethod = _
-                    CType(dynmaticMethodManager(methodId), DynamicMethod)
+                    CType(dynamicMethodManager(methodId), DynamicMethod)
 
             ' A missing key yields Nothing, so each methodId is emitted once and its DynamicMethod
             ' is reused for every target object.
-            If CType(dynamicMethod, MethodInfo) Is Nothing Then
+            If dynamicMethod Is Nothing Then
                 Dim methodInfo As MethodSignature = _
                         SignatureResolver.GetMethodInfo(methodId)
 
                 dynamicMethod = _
                         DynamicMethodEmitter.CreateDynamicMethod(methodId, _
                                                                  methodInfo)
-                dynmaticMethodManager(methodId) = dynamicMethod
+                dynamicMethodManager(methodId) = dynamicMethod
             End If
 
             ' delegateTypeId must be a type token from the module that defines DelegateCache;
